@@ -1026,4 +1026,26 @@ Partial Public Class Form1
     ''' memory held until finalization.
     ''' </summary>
     Dim bmp As Bitmap
+
+    ''' <summary>
+    ''' The one Form1 of the program: the default instance (My.Forms.Form1), which is also the
+    ''' window shown at start.
+    ''' </summary>
+    Public Shared Property DefInstance() As Form1
+        Get
+            If m_vb6FormDefInstance Is Nothing OrElse m_vb6FormDefInstance.IsDisposed Then
+                If m_InitializingDefInstance Then Return m_vb6FormDefInstance
+                m_InitializingDefInstance = True
+                Try
+                    m_vb6FormDefInstance = My.Forms.Form1
+                Finally
+                    m_InitializingDefInstance = False
+                End Try
+            End If
+            Return m_vb6FormDefInstance
+        End Get
+        Set(ByVal value As Form1)
+            m_vb6FormDefInstance = value
+        End Set
+    End Property
 End Class
