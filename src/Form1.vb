@@ -1028,13 +1028,12 @@ Partial Public Class Form1
     Dim bmp As Bitmap
 
     ''' <summary>
-    ''' The one Form1 of the program: the default instance (My.Forms.Form1), which is also the
-    ''' window shown at start.
+    ''' The one Form1 of the program: the default instance (My.Forms.Form1, kept per thread), which
+    ''' is also the window shown at start. While it is being created, the last one is returned.
     ''' </summary>
     Public Shared Property DefInstance() As Form1
         Get
-            If m_vb6FormDefInstance Is Nothing OrElse m_vb6FormDefInstance.IsDisposed Then
-                If m_InitializingDefInstance Then Return m_vb6FormDefInstance
+            If Not m_InitializingDefInstance Then
                 m_InitializingDefInstance = True
                 Try
                     m_vb6FormDefInstance = My.Forms.Form1
