@@ -173,7 +173,7 @@ Partial Public Class Form1
                         RTB_Error.Text = "Error: Units outside array!!!"
                     End If
                     DGV_InputReg.Rows(sn - 1).Cells(reg).Value = Module1.psiunits(temp)
-                    displayunits = Module1.psiunits(Int2Type(0, 2, sn))
+                    displayunits = Module1.psiunits(temp)
                     lng = reg
                 End If
                 If InputRegHeader(reg) = -23 Then                    'PSI Header
@@ -490,7 +490,7 @@ Partial Public Class Form1
                 If InputRegHeader(reg) < -1 And InputRegHeader(reg) > -10 Then
                     orglng = Math.Abs(InputRegHeader(reg)) - 1
                     ' The decimal places for these columns come from holding register 4.
-                    DGV_InputReg.Rows(sn - 1).Cells(reg).Value = decimalplace(Int2Type(0, InputRegHeader(reg), sn), (HoldRegValues(sn, 4)))
+                    DGV_InputReg.Rows(sn - 1).Cells(reg).Value = decimalplace(Int2Type(0, orglng, sn), (HoldRegValues(sn, 4)))
                     lng = reg
                 End If
             Next
