@@ -19,7 +19,7 @@ Module database
 
         Dim wordercount As Integer
 
-        Dim sConnection As String = "Data Source=sqlserver.example\PRODSQL; Initial Catalog=RMA2000SQLA; Integrated Security=true"
+        Dim sConnection As String = My.Settings.RMA2000SQLAConnectionString
         Dim Dbclient As New SqlConnection(sConnection)
 
         'Open SQL data connection.
@@ -78,7 +78,7 @@ Module database
 
         Dim productcount As Integer
 
-        Dim sConnection As String = "Data Source=sqlserver.example\PRODSQL; Initial Catalog=RMA2000SQLA; Integrated Security=true"
+        Dim sConnection As String = My.Settings.RMA2000SQLAConnectionString
         Dim Dbclient As New SqlConnection(sConnection)
 
         'Open SQL data connection.
@@ -135,7 +135,7 @@ Module database
     End Sub
     Public Sub GetDefaultParm(ByVal dp As Integer)
         Dim Parmcount As Integer
-        Dim sConnection As String = "Data Source=sqlserver.example\PRODSQL; Initial Catalog=RMA2000SQLA; Integrated Security=true"
+        Dim sConnection As String = My.Settings.RMA2000SQLAConnectionString
 
         Dim Dbclient As New SqlConnection(sConnection)
         Dim comm As SqlCommand
@@ -166,7 +166,7 @@ Module database
         End Try
     End Sub
     Public Sub SaveDefaultParm(ByVal dpa() As String)
-        Dim sConnection As String = "Data Source=sqlserver.example\PRODSQL; Initial Catalog=RMA2000SQLA; Integrated Security=true"
+        Dim sConnection As String = My.Settings.RMA2000SQLAConnectionString
         Dim sqlstr As String
         Dim Dbclient As New SqlConnection(sConnection)
         Dim comm As SqlCommand
@@ -201,7 +201,7 @@ Module database
 
         Dim acount As Integer
 
-        Dim sConnection As String = "Data Source=sqlserver.example\PRODSQL; Initial Catalog=RMA2000SQLA; Integrated Security=true"
+        Dim sConnection As String = My.Settings.RMA2000SQLAConnectionString
 
         Dim Dbclient As New SqlConnection(sConnection)
         Dim comm As SqlCommand
@@ -250,7 +250,7 @@ Module database
 
         Dim rcount As Integer
 
-        Dim sConnection As String = "Data Source=sqlserver.example\PRODSQL; Initial Catalog=RMA2000SQLA; Integrated Security=true"
+        Dim sConnection As String = My.Settings.RMA2000SQLAConnectionString
 
         Dim Dbclient As New SqlConnection(sConnection)
         Dim comm As SqlCommand
@@ -301,7 +301,7 @@ Module database
 
         Dim pgcount As Integer
 
-        Dim sConnection As String = "Data Source=sqlserver.example\PRODSQL; Initial Catalog=RMA2000SQLA; Integrated Security=true"
+        Dim sConnection As String = My.Settings.RMA2000SQLAConnectionString
 
         Dim Dbclient As New SqlConnection(sConnection)
         Dim comm As SqlCommand
@@ -373,7 +373,7 @@ Module database
             Return 1
         End If
 
-        Dim sConnection As String = "Data Source=sqlserver.example\PRODSQL; Initial Catalog=RMA2000SQLA; Integrated Security=true"
+        Dim sConnection As String = My.Settings.RMA2000SQLAConnectionString
 
         Dim Dbclient As New SqlConnection(sConnection)
         Dim sqlstr As String
@@ -416,7 +416,7 @@ Module database
     Public Sub SaveDefaultParm(ByVal pt As String, ByVal tp As Integer)
         Dim sqlstr As String
 
-        Dim sConnection As String = "Data Source=sqlserver.example\PRODSQL; Initial Catalog=RMA2000SQLA; Integrated Security=true"
+        Dim sConnection As String = My.Settings.RMA2000SQLAConnectionString
         Dim defaultid As String = 0
         Dim newparm As Integer = 0
 

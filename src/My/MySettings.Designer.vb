@@ -27,5 +27,20 @@ Namespace My
                 Return CType(Me("mpxConnectionString"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=sqlserver.example\PRODSQL; Initial Catalog=RMA2000SQLA; Integrated Security=true")>  _
+        Public ReadOnly Property RMA2000SQLAConnectionString() As String
+            Get
+                Return CType(Me("RMA2000SQLAConnectionString"),String)
+            End Get
+        End Property
     End Class
+    
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()>  _
+    Friend Module MySettingsProperty
+        Friend ReadOnly Property Settings As MySettings = MySettings.Default
+    End Module
 End Namespace
