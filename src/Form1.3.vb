@@ -555,7 +555,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub CBX_ModeDisable_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CBX_ModeDisable_CheckedChanged(sender As Object, e As EventArgs) Handles CBX_ModeDisable.CheckedChanged
         ' SetupDGV rebuilds the grids only once mainstarted is 1. Before that, the change is
         ' ignored.
         If mainstarted = 1 Then
@@ -563,7 +563,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub CBX_AutoScroll_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CBX_AutoScroll_CheckedChanged(sender As Object, e As EventArgs) Handles CBX_AutoScroll.CheckedChanged
         If CBX_AutoScroll.Checked = False Then
             AutoScroll = False
         Else

@@ -1,7 +1,6 @@
 Imports System.Windows.Forms.DataVisualization.Charting
 Imports System.Drawing.Image
 Imports System.Drawing.Printing
-Imports System.Text.Encoding
 
 Imports System.Runtime.InteropServices.Marshal
 Imports System.Windows.Forms.VisualStyles.VisualStyleElement
@@ -9,7 +8,7 @@ Imports System.Windows.Forms.VisualStyles.VisualStyleElement
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub CB_SenType_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub CB_SenType_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles CB_SenType.SelectedIndexChanged
         ' All type-specific controls are hidden first, and each case shows only its own.
         CBX_MPR_Top.Visible = False
         MI_InternalLoggingM.Visible = False
@@ -110,7 +109,7 @@ Partial Public Class Form1
         SetupDGV()
     End Sub
 
-    Private Sub CB_SenNum_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub CB_SenNum_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles CB_SenNum.SelectedIndexChanged
         Dim k As Integer
         DGV_SenNumbers.Rows.Clear()
         CB_P_SenNumInput.Items.Clear()
@@ -202,7 +201,7 @@ Partial Public Class Form1
         SetupDGV()
     End Sub
 
-    Private Sub B_SenTypeDetect_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub B_SenTypeDetect_Click(sender As System.Object, e As System.EventArgs) Handles B_SenTypeDetect.Click
         Dim k As Integer
         If sentype = -1 Then
             RTB_Error.Text = ""
@@ -222,7 +221,7 @@ Partial Public Class Form1
 
         End If
     End Sub
-    Private Sub B_ChangeComm_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub B_ChangeComm_Click(sender As System.Object, e As System.EventArgs) Handles B_ChangeComm.Click
         BDRate = CB_BaudRate.SelectedIndex
         parity = CB_Parity.SelectedIndex
         stopbit = CB_Stopbit.SelectedIndex
@@ -237,7 +236,7 @@ Partial Public Class Form1
         usbcomm()
     End Sub
 
-    Private Sub B_CommConfig_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub B_CommConfig_Click(sender As System.Object, e As System.EventArgs) Handles CommunicationToolStripMenuItem.Click
         P_InputRegisters.Visible = False
         P_Configuration.Visible = True
     End Sub
@@ -462,7 +461,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Timer2_Tick(sender As System.Object, e As System.EventArgs)
+    Private Sub Timer2_Tick(sender As System.Object, e As System.EventArgs) Handles Timer2.Tick
 
         Dim sennuminp As Integer
         ' Runs every tick, so TB_PG7_ID must always hold a number in Int16 range or
@@ -555,7 +554,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Timer5_Tick(sender As System.Object, e As System.EventArgs)
+    Private Sub Timer5_Tick(sender As System.Object, e As System.EventArgs) Handles Timer5.Tick
         Dim k As Integer = 0
         time2 = GetTickCount
         If time2 > timemain Then
@@ -588,7 +587,7 @@ Partial Public Class Form1
     End Sub
 
     '******************************************************************************
-    Private Sub CBX_ProbeRunner_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub CBX_ProbeRunner_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CBX_ProbeRunner.CheckedChanged
         If CBX_ProbeRunner.Checked = True Then
             RTB_Error.Text = "Scaning probe. Please Input."
             proberunner()

@@ -193,7 +193,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub B_FindID_Click(sender As Object, e As EventArgs)
+    Private Sub B_FindID_Click(sender As Object, e As EventArgs) Handles B_FindID.Click
 
         TB_FindID.Text = "1"
         TB_IDfound.Text = " "

@@ -239,6 +239,17 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             owner.Changed()
             Return Items.Count - 1
         End Function
+
+        Public Sub Clear()
+            Items.Clear()
+            owner.Changed()
+        End Sub
+
+        Public ReadOnly Property Count As Integer
+            Get
+                Return Items.Count
+            End Get
+        End Property
     End Class
 
     Friend NotInheritable Class DataPoint
