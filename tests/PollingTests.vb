@@ -20,13 +20,20 @@ Public Class PollingTests
     End Sub
 
     ''' <summary>
+    ''' Chooses count sensors in CB_SenNum, as a change of selection does.
+    ''' </summary>
+    Private Sub ChooseSensors(ByVal count As Integer)
+        form.CB_SenNum.SelectedIndex = -1
+        form.CB_SenNum.SelectedIndex = count - 1
+    End Sub
+
+    ''' <summary>
     ''' Chooses the sensor type and count as the configuration does, then runs the start's
     ''' mainloop with continual reading on, for ms milliseconds.
     ''' </summary>
     Private Sub Poll(ByVal senType As Integer, ByVal count As Integer, ByVal ms As Integer)
         form.CB_SenType.SelectedIndex = senType
-        form.CB_SenNum.SelectedIndex = -1
-        form.CB_SenNum.SelectedIndex = count - 1
+        ChooseSensors(count)
         mainstarted = 0
         sennum = 1
         delay = 0
@@ -123,6 +130,7 @@ Public Class PollingTests
             sennum = 1
             Raise(form.B_SenTypeDetect, "OnClick")
             Assert.That(sentype, [Is].EqualTo(9))
+            Assert.That(form.DGV_InputReg.Columns(1).HeaderText, [Is].EqualTo("Weight"))
             Assert.That(form.RTB_Error.Text, [Does].StartWith("9"))
         End Using
     End Sub
@@ -169,7 +177,7 @@ Public Class PollingTests
         Using line As New SensorLine(85, "1 input 0 5" & vbLf & "11 holding 423 0" & vbLf)
             line.OpenInProgram()
             form.CB_SenType.SelectedIndex = 5
-            form.CB_SenNum.SelectedIndex = 0
+            ChooseSensors(1)
             form.NumRows()
             form.TB_PG7_ID.Text = "11"
             form.TB_Starttime.Text = ""
@@ -222,7 +230,7 @@ Public Class PollingTests
     <Test>
     Public Sub GraphDistAddsOnePointPerSensorPerCall()
         form.CB_SenType.SelectedIndex = 5
-        form.CB_SenNum.SelectedIndex = 1
+        ChooseSensors(2)
         form.NumRows()
         log_line_count = 0
         form.graphDist(0)
@@ -256,5 +264,51 @@ Public Class PollingTests
         HoldRegValues(1, 6) = &HFFFF
         Assert.That(form.modre4string(0, 5, 1), [Is].EqualTo("123400AB"))
         Assert.That(form.modre4string(1, 5, 1), [Is].EqualTo("0001FFFF"))
+    End Sub
+
+    <Test>
+    Public Sub Timer2ReadsTheHoldingRegistersBackAfterASendAll()
+        Using line As New SensorLine(87, "1 holding 5 321" & vbLf & "1 holding 104 9" & vbLf)
+            line.OpenInProgram()
+            form.CB_SenType.SelectedIndex = 5
+            sennum = 1
+            sennumid(1) = 1
+            savedone = 1
+            savetime = 0
+            recAsend = 1
+            Raise(form.Timer2, "OnTick")
+            Assert.That(recAsend, [Is].EqualTo(0))
+            Assert.That({HoldRegValues(1, 5), HoldRegValues(1, 104)}, [Is].EqualTo({321, 9}))
+            Assert.That(form.DGV_Hold.Rows(5).Cells(3).Value, [Is].EqualTo(321))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub LognowAppendsTheReadingsToTheLogFile()
+        ChooseSensors(2)
+        form.NumRows()
+        form.DGV_InputReg.Rows(1).Cells(1).Value = 77
+        form.TB_FileDataPath.Text = Path.GetTempPath()
+        form.TB_FileName.Text = "rs485-log-test"
+        form.TB_LogCount.Text = ""
+        Dim logFile = Path.Combine(Path.GetTempPath(), "rs485-log-test.csv")
+        File.Delete(logFile)
+        form.lognow()
+        form.lognow()
+        Dim lines = File.ReadAllLines(logFile)
+        File.Delete(logFile)
+        Assert.That(lines.Length, [Is].EqualTo(2))
+        Assert.That(lines(0), [Does].Contain(",Sensor 1,").And.Contain(",Sensor 2,77,"))
+        Assert.That(form.TB_LogCount.Text, [Is].EqualTo("2"))
+    End Sub
+
+    <Test>
+    Public Sub ChartcolumnDrawsTheTickedSensors()
+        form.CB_SenType.SelectedIndex = 5
+        ChooseSensors(2)
+        form.NumRows()
+        form.DGV_BarGraph.Rows(0).Cells(1).Value = False
+        form.chartcolumn()
+        Assert.That(form.CT_Bar.Series("Series1").Points.Count, [Is].EqualTo(1))
     End Sub
 End Class
