@@ -59,7 +59,6 @@ Partial Module Module1
     Public Sub FINDCOMM()
         Dim f As Form1 = Form1.DefInstance
         Dim names() As String = SerialPort.GetPortNames()
-        Array.Sort(names)
         f.CB_Commport.Items.Clear()
         f.CB_Commport.Items.AddRange(names)
         If commport >= names.Length Then commport = 0
