@@ -18,8 +18,6 @@ Partial Public Class Form1
         DGV_GraphicLogging.Rows.Clear()
         DGV_BarGraph.Rows.Clear()
         For k = 1 To numofsensors
-            If sennumid(k) < 1 Then sennumid(k) = k
-            If sendecription(k - 1).Length <= 2 Then sendecription(k - 1) = "Sensor " & k
             DGV_InputReg.Rows.Add()
             DGV_InputReg.Rows(k - 1).Cells(0).Value = sendecription(k - 1)
             DGV_InputReg.Rows(k - 1).Cells(9).Value = sennumid(k)
