@@ -75,7 +75,8 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Adds the CRC to the length bytes of mods, starts a new reply and sends the frame.
+    ''' Adds the CRC to the length bytes of mods, takes in what has arrived before it (such as a
+    ''' late echo), starts a new reply and sends the frame.
     ''' </summary>
     Private Sub SendFrame(ByVal length As Integer)
         Dim crc As Long = CRC16A(mods, length)
@@ -83,6 +84,7 @@ Partial Public Class Form1
         mods(length + 1) = CByte(crc \ 256)
         Dim frame(length + 1) As Byte
         Array.Copy(mods, frame, length + 2)
+        If USB > 0 Then UsbM.ReadData()
         Array.Clear(CommData, 0, CommData.Length)
         CommPoint = 0
         CommShown = 0
@@ -171,6 +173,7 @@ Partial Public Class Form1
                 hidUsage = MyHid.GetDeviceCapabilities(hidHandle)
                 readHandle = FileIO.CreateFile(myDevicePathName, FileIO.GENERIC_READ, share, IntPtr.Zero, FileIO.OPEN_EXISTING, 0, 0)
                 writeHandle = FileIO.CreateFile(myDevicePathName, FileIO.GENERIC_WRITE, share, IntPtr.Zero, FileIO.OPEN_EXISTING, 0, 0)
+                UsbM.hidHandle = writeHandle
                 TB_CommInfo.Text = "USB OK " & hidUsage
             Else
                 TB_CommInfo.Text = "USB Not Found"
@@ -183,10 +186,12 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Sends buffer to the bridge as an output report and reads the reply report into modre.
+    ''' Sends buffer to the bridge as an output report and reads the reply report into modre,
+    ''' which holds no reply when none comes.
     ''' </summary>
     Private Sub communication(ByVal buffer() As Byte)
         Dim n As Integer
+        Array.Clear(modre, 0, modre.Length)
         If Not myDeviceDetected Then FindTheHid()
         If Not myDeviceDetected Then Exit Sub
         ' The first byte of each report is the report ID, 0 for this device.

@@ -137,10 +137,21 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' START Communication: applies the communication settings and turns continual reading on.
+    ''' START Communication: applies the communication settings and the sensor list, lays out one
+    ''' row per sensor and turns continual reading on, from the next request.
     ''' </summary>
     Private Sub MI_STARTCommunication_Click(sender As Object, e As EventArgs) Handles MI_STARTCommunication.Click
         B_ChangeComm_Click(sender, e)
+        savesennumid()
+        NumRows()
+        delay = 0
         CBX_SensorRead.Checked = True
+    End Sub
+
+    ''' <summary>
+    ''' The sensor picked here (sensor 1 when none is) fills the detail grids and TB_CommGoodBad.
+    ''' </summary>
+    Private Sub CB_P_SenNumInput_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CB_P_SenNumInput.SelectedIndexChanged
+        sennumInput = Math.Max(CB_P_SenNumInput.SelectedIndex, 0) + 1
     End Sub
 End Class

@@ -29,7 +29,7 @@ Public Class USB_code
 
      Dim MyDeviceManagement As New DeviceManagement
 
-     Private hidHandle As SafeFileHandle
+     Friend hidHandle As SafeFileHandle
      Private hidUsage As String
 
 

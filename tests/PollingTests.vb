@@ -28,17 +28,16 @@ Public Class PollingTests
     End Sub
 
     ''' <summary>
-    ''' Chooses the sensor type and count as the configuration does, then runs the start's
-    ''' mainloop with continual reading on, for ms milliseconds.
+    ''' Chooses the sensor type and count as the configuration does and picks sensor shown, then
+    ''' STARTs Communication and lets the poll that the start keeps going (Timer5) run for ms
+    ''' milliseconds.
     ''' </summary>
-    Private Sub Poll(ByVal senType As Integer, ByVal count As Integer, ByVal ms As Integer)
+    Private Sub Poll(ByVal senType As Integer, ByVal count As Integer, ByVal shown As Integer, ByVal ms As Integer)
         form.CB_SenType.SelectedIndex = senType
         ChooseSensors(count)
-        mainstarted = 0
-        sennum = 1
-        delay = 0
-        form.CBX_SensorRead.Checked = True
-        form.mainloop()
+        form.CB_P_SenNumInput.SelectedIndex = shown - 1
+        Raise(form.MI_STARTCommunication, "OnClick")
+        form.Timer5.Enabled = True
         form.DelayMilSecNc(ms)
         form.CBX_SensorRead.Checked = False
     End Sub
@@ -67,16 +66,20 @@ Public Class PollingTests
     End Sub
 
     <Test>
-    Public Sub PollCycleOverTwoSensorsFillsTheGridAndCountsGoodReplies()
+    Public Sub StartPollsTheChosenSensorsAndShowsThePickedOne()
         Using line As New SensorLine(81, TwoSensors)
             line.OpenInProgram()
+            Poll(5, 1, 1, 1000)
+            Assert.That(form.DGV_InputReg.RowCount, [Is].EqualTo(1))
+            ' Then three sensors, of which the third doesn't answer and is picked.
+            Array.Clear(InputRegValues, 0, InputRegValues.Length)
             Dim good = commgood
-            Poll(5, 2, 3000)
-            Assert.That(form.DGV_InputReg.RowCount, [Is].EqualTo(2))
+            Poll(5, 3, 3, 4000)
+            Assert.That(form.DGV_InputReg.RowCount, [Is].EqualTo(3))
             Assert.That({InputRegValues(1, 0), InputRegValues(2, 0)}, [Is].EqualTo({1234, 2345}))
             Assert.That(commgood - good, [Is].GreaterThanOrEqualTo(2))
-            Assert.That({SenGood(1), SenGood(2)}, [Is].EqualTo({0, 0}))
-            Assert.That(form.TB_CommGoodBad.Text, [Is].EqualTo("Comm Good"))
+            Assert.That({SenGood(1), SenGood(2), SenGood(3)}, [Is].EqualTo({0, 0, 1}))
+            Assert.That(form.TB_CommGoodBad.Text, [Is].EqualTo("Comm BAD"))
         End Using
     End Sub
 
@@ -84,16 +87,29 @@ Public Class PollingTests
     Public Sub SensorThatStopsAnsweringTurnsYellowAndIsZeroed()
         Using line As New SensorLine(82, "1 input 0 1234" & vbLf)
             line.OpenInProgram()
-            sennumInput = 2
             form.CBX_ZeroOnError.Checked = True
             Dim bad = commbad
-            Poll(5, 2, 3000)
+            Poll(5, 2, 2, 3000)
             Assert.That(SenGood(2), [Is].EqualTo(1))
             Assert.That(commbad, [Is].GreaterThan(bad))
             Assert.That(form.DGV_InputReg.Rows(1).Cells(1).Style.BackColor, [Is].EqualTo(Color.Yellow))
             Assert.That(form.DGV_InputReg.Rows(0).Cells(1).Style.BackColor, [Is].EqualTo(Color.White))
             Assert.That(form.TB_CommGoodBad.Text, [Is].EqualTo("Comm BAD"))
             Assert.That({1, 2, 3}.Select(Function(c) form.DGV_InputReg.Rows(1).Cells(c).Value), [Is].All.EqualTo(0))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub PollWithUsbTickedAndNoBridgeIsCountedBad()
+        Using line As New SensorLine(88, TwoSensors)
+            line.OpenInProgram()
+            Poll(5, 1, 1, 1500)
+            Assert.That(form.TB_CommGoodBad.Text, [Is].EqualTo("Comm Good"))
+            form.CBX_USB.Checked = True
+            Poll(5, 1, 1, 1500)
+            Assert.That(SenGood(1), [Is].EqualTo(1))
+            Assert.That(form.TB_CommGoodBad.Text, [Is].EqualTo("Comm BAD"))
+            Assert.That(form.DGV_InputReg.Rows(0).Cells(1).Style.BackColor, [Is].EqualTo(Color.Yellow))
         End Using
     End Sub
 
@@ -191,14 +207,20 @@ Public Class PollingTests
             delay = 0
             Raise(form.Timer2, "OnTick")
             Assert.That(OnOff, [Is].EqualTo(10))
-            Assert.That(Relay(), [Is].EqualTo(8))
-            ' Power comes back: polling resumes, and once the sensor has answered the relay is switched on.
+            Assert.That(form.lstResults.Items, [Has].Member("Write 11:423 = 8 'Reset value'"))
+            ' Power comes back later, the last echo unread: polling resumes, the first poll reads
+            ' the sensor, and once it has answered the relay is switched on.
+            form.DelayMilSecNc(300)
+            InputRegValues(1, 0) = 0
+            Dim bad = commbad
             form.Timer5.Enabled = True
             Raise(form.Timer2, "OnTick")
             form.CBX_PowerUp.Checked = False
             Assert.That(form.CBX_SensorRead.Checked, [Is].True)
             form.DelayMilSecNc(3000)
             Assert.That(OnOff, [Is].EqualTo(0))
+            Assert.That(InputRegValues(1, 0), [Is].EqualTo(5))
+            Assert.That(commbad, [Is].EqualTo(bad))
             Assert.That(Relay(), [Is].EqualTo(6))
             Assert.That(Val(form.TB_Starttime.Text), [Is].GreaterThan(0))
         End Using

@@ -42,7 +42,8 @@ Public Class SensorLine
 
     ''' <summary>
     ''' Lists the serial ports into CB_Commport as the program does (FINDCOMM) and opens this
-    ''' line at 9600 baud, no parity, one stop bit.
+    ''' line at 9600 baud, no parity, one stop bit; the communication settings show the same, so
+    ''' START Communication opens it again.
     ''' </summary>
     Public Sub OpenInProgram()
         Dim form = Form1.DefInstance
@@ -52,6 +53,11 @@ Public Class SensorLine
         stopbit = 0
         FINDCOMM()
         commport = form.CB_Commport.Items.IndexOf(PortName)
+        form.CB_Commport.SelectedIndex = commport
+        form.CB_BaudRate.SelectedIndex = BDRate
+        form.CB_Parity.SelectedIndex = parity
+        form.CB_Stopbit.SelectedIndex = stopbit
+        form.CBX_USB.Checked = False
         form.usbcomm()
         Assert.That(SerielH, [Is].True, form.TB_CommInfo.Text)
     End Sub
