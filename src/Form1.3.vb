@@ -469,7 +469,7 @@ Partial Public Class Form1
                             Else
                                 data1 = volumet(HoldRegValues(sn, 3))
                             End If
-                            DGV_InputReg.Rows(sn - 1).Cells(reg).Value = convertdecimal((Int2Type(0, InputRegHeader(reg), sn)), sn)
+                            DGV_InputReg.Rows(sn - 1).Cells(reg).Value = convertdecimal((Int2Type(0, InputRegHeader(reg), sn)), sn) & " " & data1
                         End If
 
                     End If

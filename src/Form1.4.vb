@@ -17,6 +17,9 @@ Partial Public Class Form1
         B_HighTest.Visible = False
         B_Defaults.Visible = False
         B_7300.Visible = False
+        B_BlankingP.Visible = False
+        B_BlankingP5.Visible = False
+        B_BlankingN5.Visible = False
         CB_TestType.Visible = False
         P_Final.Visible = False
         B_ProductLoad.Visible = False
@@ -464,9 +467,7 @@ Partial Public Class Form1
     Private Sub Timer2_Tick(sender As System.Object, e As System.EventArgs) Handles Timer2.Tick
 
         Dim sennuminp As Integer
-        ' Runs every tick, so TB_PG7_ID must always hold a number in Int16 range or
-        ' Convert.ToInt16 throws.
-        Dim Addr As Integer = Convert.ToInt16(TB_PG7_ID.Text)
+        Dim Addr As Integer
         Dim time As Integer
         If savedone = 1 Then
 
@@ -503,6 +504,9 @@ Partial Public Class Form1
         If CBX_PowerUp.Checked = True Then
             Dim ms As Integer
 
+            ' The relay's address: with power cycling on, TB_PG7_ID must hold a number in Int16
+            ' range or Convert.ToInt16 throws.
+            Addr = Convert.ToInt16(TB_PG7_ID.Text)
             ms = GetTickCount()
             ' OFFdelay and ONdelay are both set from the moment power goes off: power returns
             ' PowerON ms later, and the next off comes PowerOFF ms later. StartTime 1 and
@@ -605,6 +609,8 @@ Partial Public Class Form1
         Timer2.Enabled = False
 
         time = GetTickCount()
+        ' With no change of reading before the cap, the time shown is the whole run.
+        pstime = time
         TB_Temp.Text = Convert.ToString(DGV_InputReg.Rows(0).Cells(4).Value)
         TB_Date.Text = Convert.ToString(DateTime.Now)
         savetime = GetTickCount() + 120000

@@ -313,10 +313,10 @@ Module Module2
             f8 = CSng((1 / 2 * f5 * f5 * (f7 - Sin(f7))))
             VolumeT = f8 * f3 + f6 * f3 * VDist
         Else
-            VolumeT = CSng(f9 + f6 * f3 * VDist)
-            ' Clamping keeps Acos in range. At full height Theta is 0 and the whole top half is
-            ' added.
+            ' Clamping keeps the flat part at full and Acos in range. At full height Theta is 0
+            ' and the whole top half is added.
             If VDist > f2 Then VDist = CSng(f2)
+            VolumeT = CSng(f9 + f6 * f3 * VDist)
             'amount of the circle to subtract
             'need to subtract away the segment
             Theta = CSng(f2 - VDist)

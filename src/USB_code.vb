@@ -44,9 +44,9 @@ Public Class USB_code
          Dim verk As Long
          Dim SendBuffer2(8) As Byte
      Try
-         ' Any USB value from 1 to 8 uses the serial port; when SerielH is False nothing is
-         ' sent, but the method still returns here.
-         If USB > 0 And USB < 9 Then
+         ' Any USB value from 1 to 8 but 3 (the network) uses the serial port; when SerielH is
+         ' False nothing is sent, but the method still returns here.
+         If USB > 0 And USB < 9 And USB <> 3 Then
              If SerielH Then
                  ' Serial frame is six bytes: &HAA header, four command bytes, &H55 trailer.
                  SendByte(0) = &HAA
@@ -108,7 +108,7 @@ Public Class USB_code
          Dim verk As Long
          Dim SendBuffer2(8) As Byte
          Try
-             If USB > 0 And USB < 9 Then
+             If USB > 0 And USB < 9 And USB <> 3 Then
                  If SerielH Then
                      ' The Modbus buffer is sent unchanged, without the &HAA/&H55 wrapping used
                      ' by WriteData.
@@ -135,10 +135,10 @@ Public Class USB_code
          Dim n As Integer
          Dim verk As Long
          Dim NoB As Integer
-         ' Every read path needs the serial port open, including the network one.
-         If Not SerComm.IsOpen Then Exit Sub
+         ' Every read path but the network one needs the serial port open.
+         If Not SerComm.IsOpen And USB <> 3 Then Exit Sub
          Try
-             If USB > 0 And USB < 9 Then
+             If USB > 0 And USB < 9 And USB <> 3 Then
                  If Not SerielH Then CommMess() : Exit Sub
                  While SerComm.Read(1) > 0
                      CommData(CommPoint) = SerData
@@ -153,9 +153,9 @@ Public Class USB_code
              If USB = 3 Then
 
                  Dim stream As NetworkStream = myclient(ProductCurrentIndex).GetStream()
-                 ' Network data is written from index 0 of CommData and CommPoint is not moved,
-                 ' so each read replaces earlier bytes instead of appending.
-                 stream.Read(CommData, 0, myclient(ProductCurrentIndex).ReceiveBufferSize)
+                 ' Network data that has arrived is written from index 0 of CommData and CommPoint
+                 ' is not moved, so each read replaces earlier bytes instead of appending.
+                 If stream.DataAvailable Then stream.Read(CommData, 0, CommData.Length)
                  CommMess()
                  Exit Sub
              End If

@@ -64,7 +64,8 @@ Module database
 
             reader2.Close()
 
-        Catch
+        Catch ex As Exception
+            Form1.DefInstance.RTB_Error.Text = Form1.DefInstance.RTB_Error.Text & "Error: Loading work orders" & vbCrLf & ex.Message & vbCrLf
         Finally
 
             Dbclient.Close()
@@ -123,7 +124,8 @@ Module database
 
             reader2.Close()
 
-        Catch
+        Catch ex As Exception
+            Form1.DefInstance.RTB_Error.Text = Form1.DefInstance.RTB_Error.Text & "Error: Loading products" & vbCrLf & ex.Message & vbCrLf
         Finally
 
             Dbclient.Close()
@@ -159,7 +161,8 @@ Module database
 
             End If
             reader.Close()
-        Catch
+        Catch ex As Exception
+            Form1.DefInstance.RTB_Error.Text = Form1.DefInstance.RTB_Error.Text & "Error: Loading " & dp & vbCrLf & ex.Message & vbCrLf
         Finally
             Dbclient.Close()
             Dbclient.Dispose()
@@ -182,13 +185,14 @@ Module database
         sqlstr &= ")"
         Try
             comm = New SqlCommand(sqlstr, Dbclient)
-            comm.Parameters.AddWithValue("@id", If(products(0, 0), ""))
+            comm.Parameters.AddWithValue("@id", Form1.DefInstance.TB_DefaultID.Text)
             For i = 0 To dpa.GetUpperBound(0)
                 comm.Parameters.AddWithValue("@hd" & (i + 1), If(dpa(i), ""))
             Next
             comm.ExecuteNonQuery()
 
-        Catch
+        Catch ex As Exception
+            Form1.DefInstance.TB_ParmSetupError.Text = Form1.DefInstance.TB_ParmSetupError.Text & "Error Saving to SQL database: " & vbCrLf & ex.Message & vbCrLf
         Finally
             Dbclient.Close()
             Dbclient.Dispose()
@@ -240,7 +244,8 @@ Module database
 
             End If
             reader2.Close()
-        Catch
+        Catch ex As Exception
+            Form1.DefInstance.RTB_Error.Text = Form1.DefInstance.RTB_Error.Text & "Error: Loading accuracy" & vbCrLf & ex.Message & vbCrLf
         Finally
             Dbclient.Close()
             Dbclient.Dispose()
@@ -291,7 +296,8 @@ Module database
 
             End If
             reader2.Close()
-        Catch
+        Catch ex As Exception
+            Form1.DefInstance.RTB_Error.Text = Form1.DefInstance.RTB_Error.Text & "Error: Loading range types" & vbCrLf & ex.Message & vbCrLf
         Finally
             Dbclient.Close()
             Dbclient.Dispose()
@@ -341,7 +347,8 @@ Module database
 
             End If
             reader2.Close()
-        Catch
+        Catch ex As Exception
+            Form1.DefInstance.RTB_Error.Text = Form1.DefInstance.RTB_Error.Text & "Error: Loading defaults" & vbCrLf & ex.Message & vbCrLf
         Finally
             Dbclient.Close()
             Dbclient.Dispose()

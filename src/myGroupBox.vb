@@ -62,10 +62,14 @@ Public Class myGroupBox
 
         ' Fill the rectangle with the BackColor property so that the border does 
         ' not show behind the caption.
-        e.Graphics.FillRectangle(New SolidBrush(Me.BackColor), rect2)
+        Using brush As New SolidBrush(Me.BackColor)
+            e.Graphics.FillRectangle(brush, rect2)
+        End Using
 
         ' Use the DrawString method of Graphics to draw the caption text.
-        e.Graphics.DrawString(Me.Text, Me.Font, New SolidBrush(Me.ForeColor), rect2)
+        Using brush As New SolidBrush(Me.ForeColor)
+            e.Graphics.DrawString(Me.Text, Me.Font, brush, rect2)
+        End Using
 
     End Sub  ' OnPaint
 End Class

@@ -57,6 +57,36 @@ Public Class CommunicationTests
     End Sub
 
     <Test>
+    Public Sub NetworkLinkCarriesTheRequestAndItsReply()
+        Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        listener.Start()
+        Try
+            ProductCurrentIndex = 0
+            myclient(0) = New Net.Sockets.TcpClient("127.0.0.1", CType(listener.LocalEndpoint, Net.IPEndPoint).Port)
+            Using far = listener.AcceptTcpClient(), stream = far.GetStream()
+                stream.ReadTimeout = 2000
+                USB = 3
+                SerielH = False
+                Form1.DefInstance.SendMod(1, 4, 0, 1)
+                Dim request(7) As Byte
+                Dim n As Integer
+                Do While n < 8
+                    n += stream.Read(request, n, 8 - n)
+                Loop
+                Assert.That(request, [Is].EqualTo(mods.Take(8)))
+                Dim reply As Byte() = {1, 4, 2, 4, &HD2, 0, 0}
+                stream.Write(reply, 0, reply.Length)
+                TakeReply()
+                Assert.That(modre.Take(7), [Is].EqualTo(reply))
+            End Using
+        Finally
+            USB = 1
+            myclient(0).Close()
+            listener.Stop()
+        End Try
+    End Sub
+
+    <Test>
     Public Sub WriteDataFrameReachesTheLine()
         Using line As New SensorLine(74)
             line.OpenInProgram()

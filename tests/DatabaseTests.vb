@@ -1,7 +1,7 @@
 ''' <summary>
 ''' database.vb against the SQL Server stand-in (stubs/SqlServer), started here on a free loopback
 ''' port with a fresh database; My.Settings.RMA2000SQLAConnectionString points at it.
-''' No test takes SaveDefaultParm's failing path: it shows a MessageBox.
+''' No test takes SaveDefaultParm(pt, tp)'s failing path: it shows a MessageBox.
 ''' </summary>
 <TestFixture>
 Public Class DatabaseTests
@@ -181,13 +181,18 @@ Public Class DatabaseTests
     End Sub
 
     <Test>
-    Public Sub SaveDefaultParmDpaStoresASetUnderTheFirstProductThatGetDefaultParmDpReads()
+    Public Sub SaveDefaultParmDpaStoresASetUnderTheDefaultIDThatGetDefaultParmDpReads()
         Sql("DELETE FROM DefaultParm WHERE DefaultParmID = '88'")
-        ReDim products(1, 26) : products(0, 0) = "88"
+        ReDim products(1, 26) : products(0, 0) = "7"
+        f.TB_DefaultID.Text = "88"
         defaultparm(76) = "kept"
         SaveDefaultParm({"a", "b", "c"})
         Assert.That(Sql("SELECT hd1, hd2, hd3, hd4 FROM DefaultParm WHERE DefaultParmID = '88'"), [Is].EqualTo({"a", "b", "c", ""}))
         GetDefaultParm(88)
         Assert.That({defaultparm(0), defaultparm(3), defaultparm(75), defaultparm(76)}, [Is].EqualTo({"88", "c", "", "kept"}))
+        ' A second set under the same ID is refused, and that is shown.
+        SaveDefaultParm({"d"})
+        Assert.That(f.TB_ParmSetupError.Text, Does.StartWith("Error Saving to SQL database: " & vbCrLf))
+        Assert.That(Sql("SELECT hd1 FROM DefaultParm WHERE DefaultParmID = '88'"), [Is].EqualTo({"a"}))
     End Sub
 End Class

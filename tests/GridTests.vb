@@ -72,6 +72,16 @@ Public Class GridTests
     End Sub
 
     <Test>
+    Public Sub Type3ShowsSetpointsWithTheirUnitAndRegister3WithItsDecimals()
+        HoldRegValues(1, 1) = 3            ' mm
+        HoldRegValues(1, 4) = 2            ' decimal places of the register 3 column
+        HoldRegValues(1, 8) = 1            ' decimal places of the setpoints
+        Dim row = Poll(3, 1, 11, 2, 1234, 3, 4567, 4, 89)
+        Assert.That({row.Cells(1).Value, row.Cells(2).Value, row.Cells(3).Value, row.Cells(4).Value},
+                    [Is].EqualTo({"11", 123.4.ToString("0.0") & " mm", 8.9.ToString("0.0") & " mm", 45.67.ToString("0.00")}))
+    End Sub
+
+    <Test>
     Public Sub EngineeringModeLogsEachTripChangeOnce()
         TestMode = "Eng"
         Poll(0, 10, 5)

@@ -298,6 +298,7 @@ Public Class PollingTests
             savedone = 1
             savetime = 0
             recAsend = 1
+            form.TB_PG7_ID.Text = ""       ' no relay address, as power cycling is off
             Raise(form.Timer2, "OnTick")
             Assert.That(recAsend, [Is].EqualTo(0))
             Assert.That({HoldRegValues(1, 5), HoldRegValues(1, 104)}, [Is].EqualTo({321, 9}))
