@@ -171,7 +171,7 @@ Partial Public Class Form1
         ' Assumes the grid has at least sennumid(0) rows.
         For i = 1 To sennumid(0)
             sennumid(i) = CInt(DGV_SenNumbers.Rows(i - 1).Cells(0).Value)
-            sendecription(i - 1) = CStr(DGV_SenNumbers.Rows(i - 1).Cells(1).Value)
+            sendecription(i - 1) = Convert.ToString(DGV_SenNumbers.Rows(i - 1).Cells(1).Value)
         Next
     End Sub
 
@@ -709,6 +709,11 @@ Partial Public Class Form1
                 ' in mods.
                 If mods(Sendsame) <> modre(Sendsame) Then CRCerror = 1
             Next
+        ElseIf modre(2) + os + 1 > UBound(modre) Then
+            ' A count too large for the reply buffer comes only from a garbled reply.
+            commbad = commbad + 1
+            commloop = 0
+            CRCerror = 1
         Else
             ' Byte 2 of a read reply is the data byte count, and os counts the header bytes before
             ' the data. The CRC covers count + os bytes and is stored low byte first right after

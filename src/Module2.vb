@@ -85,8 +85,9 @@ Module Module2
             OilTank2(ValD, VolumeR)
             VolumeUnits(VolumeR, volunits)
         ElseIf Outtype = 11 Then
-            ' The polynomial applies its own unit conversion, using the module-level units rather
-            ' than the Units argument, and skips VolumeUnits.
+            ' The polynomial applies its own unit conversion, by the module-level units, which
+            ' takes the Units argument here, and skips VolumeUnits.
+            Module1.units = Units
             polynomial(ValD, VolumeR)
         Else
             VolumeR = 0

@@ -131,13 +131,12 @@ Public Class GridTests
     <TestCase(6, 500, 0, 0, 5, "1000", 261.79939, "Liters")>
     <TestCase(9, 1000, 0, 0, 5, "1000 2000 1000", 892.69908, "Liters")>
     <TestCase(10, 500, 0, 0, 5, "1000 1000 2000", 892.69908, "Liters")>
-    <TestCase(11, 2, 0, 0, 0, "1 2 3 4", 26, Nothing)>
+    <TestCase(11, 2000, 0, 3, 0, "1 2 3 4", 26, Nothing)>
     <TestCase(8, 500, 0, 0, 5, "1000", 0, "Liters")>
     <TestCase(12, 500, 0, 0, 5, "1000", 0, Nothing)>
     Public Sub VolumeCGivesLevelWeightShapeAndPolynomial(outtype As Integer, level As Single, dp As Integer, lengthUnit As Integer, volUnit As Integer, dims As String, expected As Double, name As String)
         Dim d = (dims & " 0 0 0 0 0").Split({" "c}, StringSplitOptions.RemoveEmptyEntries).Select(Function(s) CSng(s)).ToArray()
         Module2.f2 = d(0) : Module2.f3 = d(1) : Module2.f4 = d(2) : Module2.f5 = d(3) : Module2.f6 = d(4)
-        units = 0
         displayunits = Nothing
         Dim volume As Single
         VolumeC(level, volume, dp, lengthUnit, volUnit, outtype)

@@ -136,6 +136,10 @@ Public Class PollingTests
         Assert.That(form.ReceiveCheck(3), [Is].EqualTo(0))
         Assert.That(mods.Take(3), [Is].All.EqualTo(255))
         Assert.That(form.ReceiveCheck(3), [Is].EqualTo(1))
+        ' A garbled count byte, too large for the buffer, is a bad reply.
+        CommNoRec = 0
+        CommData(2) = 255
+        Assert.That(form.ReceiveCheck(3), [Is].EqualTo(1))
     End Sub
 
     <Test>
@@ -175,6 +179,9 @@ Public Class PollingTests
         Assert.That(form.DGV_SenNumbers.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(1).Value), [Is].EqualTo({"Sensor 1", "Sensor 2", "Sensor 3"}))
         Assert.That(form.CB_P_SenNumInput.Items.Count, [Is].EqualTo(3))
         Assert.That(sennumid.Take(4), [Is].EqualTo({3, 1, 2, 3}))
+        form.DGV_SenNumbers.Rows(1).Cells(1).Value = DBNull.Value     ' a description cleared
+        form.savesennumid()
+        Assert.That(sendecription(1), [Is].Empty)
     End Sub
 
     ''' <summary>
