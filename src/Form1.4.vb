@@ -228,7 +228,7 @@ Partial Public Class Form1
         BDRate = CB_BaudRate.SelectedIndex
         parity = CB_Parity.SelectedIndex
         stopbit = CB_Stopbit.SelectedIndex
-        commport = Convert.ToInt16(CB_Commport.SelectedIndex)
+        commport = CB_Commport.SelectedIndex
         ' USB is 0 when the box is checked and 1 otherwise; ReceiveCheck and mainloop test USB >
         ' 0.
         If CBX_USB.Checked = True Then
@@ -354,8 +354,7 @@ Partial Public Class Form1
                 Timer5.Enabled = True
                 Exit Sub
             ElseIf delay = 2 Then
-                Dim u32 As Integer
-                Dim s16 As String
+                Dim elapsed As Integer
                 delay = 0
 
                 j = ReceiveCheck(3)
@@ -365,10 +364,9 @@ Partial Public Class Form1
                     ' Start-up time is measured from the power-off command in Timer2 to the first
                     ' good reply; e.g. 4370 ms shows "4.4". StartTime 2 stops further updates.
                     If StartTime = 1 Then
-                        u32 = GetTickCount()
-                        u32 = u32 - onofftime
-                        s16 = Format(u32 / 1000, "#0.0")
-                        TB_Starttime.Text = s16
+                        elapsed = GetTickCount()
+                        elapsed = elapsed - onofftime
+                        TB_Starttime.Text = Format(elapsed / 1000, "#0.0")
                         StartTime = 2
                     End If
 
@@ -466,7 +464,7 @@ Partial Public Class Form1
 
     Private Sub Timer2_Tick(sender As System.Object, e As System.EventArgs) Handles Timer2.Tick
 
-        Dim sennuminp As Integer
+        Dim row As Integer
         Dim Addr As Integer
         Dim time As Integer
         If savedone = 1 Then
@@ -482,11 +480,11 @@ Partial Public Class Form1
                     Exit Sub
                 End If
 
-                For sennuminp = 0 To DGV_Hold.RowCount - 1
-                    DGV_Hold.Rows(sennuminp).Cells(3).Style.BackColor = Color.White
+                For row = 0 To DGV_Hold.RowCount - 1
+                    DGV_Hold.Rows(row).Cells(3).Style.BackColor = Color.White
                     If CBX_ModeDisable.Checked = True Then
-                        If Holdinfo(sennuminp, 11) = 1 Then
-                            DGV_Hold.Rows(sennuminp).Cells(3).Style.BackColor = Color.Plum
+                        If Holdinfo(row, 11) = 1 Then
+                            DGV_Hold.Rows(row).Cells(3).Style.BackColor = Color.Plum
                         End If
                     End If
                 Next
@@ -725,7 +723,7 @@ Partial Public Class Form1
 
             ' High byte is CRC \ 256 and low byte is CRC mod 256; e.g. CRC &HC5CD needs crcH &HC5
             ' and crcL &HCD.
-            If CLng(crcH) = (CRC \ 256) And crcL = CRC - (CRC \ 256) * 256 Then
+            If crcH = (CRC \ 256) And crcL = CRC - (CRC \ 256) * 256 Then
 
                 commgood = commgood + 1
                 commloop = commloop + 1
@@ -747,7 +745,6 @@ Partial Public Class Form1
     End Function
     '*******************************************************************************
     Public Function milli(ByVal distm As Double, ByVal app As Double, ByVal ma4 As Double, ByVal ma20 As Double) As String
-        Dim millistr As String
         Dim ma As Double
         Dim mil As Double
         ma = 0
@@ -815,8 +812,7 @@ Partial Public Class Form1
                 End If
             End If
         End If
-        millistr = Format(ma, "0.00")
-        milli = millistr
+        milli = Format(ma, "0.00")
     End Function
 
     '*******************************************************************************
@@ -860,17 +856,17 @@ Partial Public Class Form1
             ' index 0 unused. Values must be 0–65535 or Convert.ToByte throws. Example: 1234h and
             ' 00ABh give "123400AB".
             modre4(1) = Convert.ToByte(Int(InputRegValues(sn, reg) / 256))
-            modre4(2) = Convert.ToByte(Int(InputRegValues(sn, reg) - modre4(1) * 256))
+            modre4(2) = Convert.ToByte(InputRegValues(sn, reg) - modre4(1) * 256)
             modre4(3) = Convert.ToByte(Int(InputRegValues(sn, reg + 1) / 256))
-            modre4(4) = Convert.ToByte(Int(InputRegValues(sn, reg + 1) - modre4(3) * 256))
+            modre4(4) = Convert.ToByte(InputRegValues(sn, reg + 1) - modre4(3) * 256)
         Else
             modre4(1) = Convert.ToByte(Int(HoldRegValues(sn, reg) / 256))
-            modre4(2) = Convert.ToByte(Int(HoldRegValues(sn, reg) - modre4(1) * 256))
+            modre4(2) = Convert.ToByte(HoldRegValues(sn, reg) - modre4(1) * 256)
             modre4(3) = Convert.ToByte(Int(HoldRegValues(sn, reg + 1) / 256))
-            modre4(4) = Convert.ToByte(Int(HoldRegValues(sn, reg + 1) - modre4(3) * 256))
+            modre4(4) = Convert.ToByte(HoldRegValues(sn, reg + 1) - modre4(3) * 256)
         End If
         For i = 1 To 4
-            s1 = Convert.ToString(Hex(modre4(i)))
+            s1 = Hex(modre4(i))
             ' Each byte is padded to two hex digits, so the result is always 8 characters.
             If Len(s1) < 2 Then s1 = "0" & s1
             s2 = s2 & s1

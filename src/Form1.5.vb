@@ -46,8 +46,8 @@ Partial Public Class Form1
         CH_LineMain.ChartAreas(0).AxisX.ScaleView.Zoomable = True
 
         Dim j As Integer
-        Dim c1 As String
-        Dim c2 As String
+        Dim topSeriesName As String
+        Dim timeStamp As String
         Dim s As Integer
         Dim D_Interval As Integer
 
@@ -80,11 +80,11 @@ Partial Public Class Form1
             log_line_count = 0
         Else
             ' Every row gets the same timestamp in one call, so stacked points line up on X.
-            c2 = Convert.ToString(Now())
+            timeStamp = Convert.ToString(Now())
             s = 0
 
             For j = 0 To DGV_InputReg.RowCount - 1
-                c1 = DGV_InputReg.Rows(j).Cells(0).Value & "_top"
+                topSeriesName = DGV_InputReg.Rows(j).Cells(0).Value & "_top"
 
                 Dim serie1 As New Series
                 Dim cserie1 As New Series
@@ -109,13 +109,13 @@ Partial Public Class Form1
                     ' Type 5 adds a second "_top" series for the same row. It stacks on the first
                     ' series.
                     If sentype = 5 Then
-                        cserie1.Name = c1
+                        cserie1.Name = topSeriesName
                         cserie1.Color = Color.DarkGray
                         cserie1.ChartType = SeriesChartType.StackedArea
                         cserie1.XValueType = ChartValueType.DateTime
 
                         CH_LineMain.Series.Add(cserie1)
-                        CH_LineMain.Series(c1)("PointWidth") = "0.25"
+                        CH_LineMain.Series(topSeriesName)("PointWidth") = "0.25"
                     End If
 
                 End If
@@ -126,31 +126,31 @@ Partial Public Class Form1
                 Try
                     If CB_LineViewType.SelectedIndex = 0 Then
                         If sentype = 5 Then
-                            CH_LineMain.Series.Item(DGV_InputReg.Rows(j).Cells(0).Value).Points.AddXY(c2, DGV_InputReg.Rows(j).Cells(2).Value)
-                            CH_LineMain.Series(c1).Points.AddXY(c2, DGV_InputReg.Rows(j).Cells(1).Value)
+                            CH_LineMain.Series.Item(DGV_InputReg.Rows(j).Cells(0).Value).Points.AddXY(timeStamp, DGV_InputReg.Rows(j).Cells(2).Value)
+                            CH_LineMain.Series(topSeriesName).Points.AddXY(timeStamp, DGV_InputReg.Rows(j).Cells(1).Value)
                         Else
-                            CH_LineMain.Series.Item(DGV_InputReg.Rows(j).Cells(0).Value).Points.AddXY(c2, DGV_InputReg.Rows(j).Cells(1).Value)
+                            CH_LineMain.Series.Item(DGV_InputReg.Rows(j).Cells(0).Value).Points.AddXY(timeStamp, DGV_InputReg.Rows(j).Cells(1).Value)
                         End If
 
                     Else
                         Select Case sentype
                             Case 0
-                                CH_LineMain.Series.Item(DGV_InputReg.Rows(j).Cells(0).Value).Points.AddXY(c2, DGV_InputReg.Rows(j).Cells(1).Value)
+                                CH_LineMain.Series.Item(DGV_InputReg.Rows(j).Cells(0).Value).Points.AddXY(timeStamp, DGV_InputReg.Rows(j).Cells(1).Value)
                             Case 1
-                                CH_LineMain.Series.Item(DGV_InputReg.Rows(j).Cells(0).Value).Points.AddXY(c2, DGV_InputReg.Rows(j).Cells(1).Value)
+                                CH_LineMain.Series.Item(DGV_InputReg.Rows(j).Cells(0).Value).Points.AddXY(timeStamp, DGV_InputReg.Rows(j).Cells(1).Value)
                             Case 2
-                                CH_LineMain.Series.Item(DGV_InputReg.Rows(j).Cells(0).Value).Points.AddXY(c2, DGV_InputReg.Rows(j).Cells(1).Value)
+                                CH_LineMain.Series.Item(DGV_InputReg.Rows(j).Cells(0).Value).Points.AddXY(timeStamp, DGV_InputReg.Rows(j).Cells(1).Value)
                             Case 5
-                                CH_LineMain.Series.Item(DGV_InputReg.Rows(j).Cells(0).Value).Points.AddXY(c2, DGV_InputReg.Rows(j).Cells(5).Value)
-                                CH_LineMain.Series(c1).Points.AddXY(c2, DGV_InputReg.Rows(j).Cells(4).Value)
+                                CH_LineMain.Series.Item(DGV_InputReg.Rows(j).Cells(0).Value).Points.AddXY(timeStamp, DGV_InputReg.Rows(j).Cells(5).Value)
+                                CH_LineMain.Series(topSeriesName).Points.AddXY(timeStamp, DGV_InputReg.Rows(j).Cells(4).Value)
                             Case 6
-                                CH_LineMain.Series.Item(DGV_InputReg.Rows(j).Cells(0).Value).Points.AddXY(c2, DGV_InputReg.Rows(j).Cells(4).Value)
+                                CH_LineMain.Series.Item(DGV_InputReg.Rows(j).Cells(0).Value).Points.AddXY(timeStamp, DGV_InputReg.Rows(j).Cells(4).Value)
                             Case 7
-                                CH_LineMain.Series.Item(DGV_InputReg.Rows(j).Cells(0).Value).Points.AddXY(c2, DGV_InputReg.Rows(j).Cells(1).Value)
+                                CH_LineMain.Series.Item(DGV_InputReg.Rows(j).Cells(0).Value).Points.AddXY(timeStamp, DGV_InputReg.Rows(j).Cells(1).Value)
                             Case 8
-                                CH_LineMain.Series.Item(DGV_InputReg.Rows(j).Cells(0).Value).Points.AddXY(c2, DGV_InputReg.Rows(j).Cells(1).Value)
+                                CH_LineMain.Series.Item(DGV_InputReg.Rows(j).Cells(0).Value).Points.AddXY(timeStamp, DGV_InputReg.Rows(j).Cells(1).Value)
                             Case Else
-                                CH_LineMain.Series.Item(DGV_InputReg.Rows(j).Cells(0).Value).Points.AddXY(c2, DGV_InputReg.Rows(j).Cells(1).Value)
+                                CH_LineMain.Series.Item(DGV_InputReg.Rows(j).Cells(0).Value).Points.AddXY(timeStamp, DGV_InputReg.Rows(j).Cells(1).Value)
                         End Select
                     End If
                 Catch ex As Exception
@@ -172,10 +172,10 @@ Partial Public Class Form1
                     ' two grids must keep their rows in the same order.
                     If DGV_GraphicLogging.Rows(j).Cells(1).Value = True Then
                         CH_LineMain.Series.Item(DGV_InputReg.Rows(j).Cells(0).Value).enabled = True
-                        CH_LineMain.Series(c1).Enabled = True
+                        CH_LineMain.Series(topSeriesName).Enabled = True
                     Else
                         CH_LineMain.Series.Item(DGV_InputReg.Rows(j).Cells(0).Value).enabled = False
-                        CH_LineMain.Series(c1).Enabled = False
+                        CH_LineMain.Series(topSeriesName).Enabled = False
                     End If
                 Else
                     If DGV_GraphicLogging.Rows(j).Cells(1).Value = True Then

@@ -143,7 +143,8 @@ Partial Public Class Form1
         If tmrReadTimeout Is Nothing Then
             tmrReadTimeout = New Timers.Timer(5000)
             AddHandler tmrReadTimeout.Elapsed, AddressOf OnReadTimeout
-            ' Nothing in the program starts continuous collection: the timer is joined and stopped.
+            ' Nothing in the program starts continuous collection: its handler is attached and
+            ' the timer is never started.
             tmrContinuousDataCollect = New Timers.Timer(1000)
             AddHandler tmrContinuousDataCollect.Elapsed, AddressOf OnDataCollect
         End If

@@ -172,13 +172,13 @@ Module Module2
             ' A top no wider than the bottom treats the cone as a straight cylinder of the bottom
             ' radius.
             If f2 > f3 Then
-                f6 = CSng(f2 - f3)
+                f6 = f2 - f3
             Else
                 f6 = 0
             End If
             ' Radius at the level grows linearly from the bottom radius, e.g. radii 1000 and 0
             ' with f4 1000 give 500 at level 500.
-            f2 = CSng(f3 + (f6 * VDist) / f4)
+            f2 = f3 + (f6 * VDist) / f4
             f4 = VDist
             VolumeT = CSng(PI * f4 * (f2 * f2 + f3 * f3 + f2 * f3) / 3.0)
         End If
@@ -198,8 +198,8 @@ Module Module2
         Else
             ' Below f6 the top sides are interpolated to the current level before the same formula
             ' is used.
-            f2 = CSng(f4 + (f2 - f4) * VDist / f6)
-            f3 = CSng(f5 + (f3 - f5) * VDist / f6)
+            f2 = f4 + (f2 - f4) * VDist / f6
+            f3 = f5 + (f3 - f5) * VDist / f6
             VolumeT = CSng(VDist * (f2 * f5 + f3 * f4 + 2.0 * (f2 * f3 + f4 * f5)) / 6.0)
         End If
 
@@ -272,9 +272,9 @@ Module Module2
             ' Acos((r - h) / r). In Visual Basic / is floating division, so 1 / 2 is 0.5.
             VolumeT = f8 * f3
         ElseIf VDist < f5 + f6 Then
-            VolumeT = CSng(f9 + (VDist - f5) * f4 * f3)
+            VolumeT = f9 + (VDist - f5) * f4 * f3
         Else
-            VolumeT = CSng(f9 + f6 * f4 * f3)
+            VolumeT = f9 + f6 * f4 * f3
             ' Keeps Theta non-negative so Acos stays in range. At or above full height the segment
             ' vanishes and all of f9 is added.
             If VDist < f2 Then 'need to subtract
@@ -288,7 +288,7 @@ Module Module2
             f8 = CSng((1 / 2 * f5 * f5 * (f7 - Sin(f7))))
             f8 = f8 * f3
             If f8 < f9 Then
-                a1 = CSng(f9 - f8)
+                a1 = f9 - f8
             Else
                 a1 = 0
             End If
@@ -316,11 +316,11 @@ Module Module2
         Else
             ' Clamping keeps the flat part at full and Acos in range. At full height Theta is 0
             ' and the whole top half is added.
-            If VDist > f2 Then VDist = CSng(f2)
-            VolumeT = CSng(f9 + f6 * f3 * VDist)
+            If VDist > f2 Then VDist = f2
+            VolumeT = f9 + f6 * f3 * VDist
             'amount of the circle to subtract
             'need to subtract away the segment
-            Theta = CSng(f2 - VDist)
+            Theta = f2 - VDist
             'half height
             f7 = CSng((2 * Acos((f5 - Theta) / f5)))
             'segment area

@@ -146,7 +146,7 @@ Module database
         Dbclient.Open()
         Try
 
-            comm = New SqlCommand("SELECT * FROM DefaultParm WHERE DefaultParmID = '" & Convert.ToInt32(dp) & "'", Dbclient)
+            comm = New SqlCommand("SELECT * FROM DefaultParm WHERE DefaultParmID = '" & dp & "'", Dbclient)
             reader = comm.ExecuteReader
 
             If reader.HasRows Then
@@ -433,9 +433,9 @@ Module database
         Dim comm2 As SqlCommand
         Dim comm3 As SqlCommand
 
-        Dim tpcount As Integer
+        Dim copyIndex As Integer
         Dim Sqlstr2 As String
-        Dim aparm As Integer
+        Dim editIndex As Integer
         If pt = "D" Then
             defaultid = Form1.DefInstance.TB_DefaultID.Text
             Sqlstr2 = "UPDATE Products SET DefaultParmID = '" & Form1.DefInstance.TB_Product_Model.Text & "' WHERE ProductID = '" & Convert.ToInt32(Form1.DefInstance.TB_ProductID.Text) & "'"
@@ -534,12 +534,12 @@ Module database
                                 Form1.DefInstance.TB_ParmSetupError.Text = Form1.DefInstance.TB_ParmSetupError.Text & "Updated Product: " & defaultid & ", " & result & vbCrLf
                                 ' Now load the product and set forms accordingly
 
-                                tpcount = Form1.DefInstance.CB_ProductCopy.SelectedIndex
-                                aparm = Form1.DefInstance.CB_ProductEdit.SelectedIndex
+                                copyIndex = Form1.DefInstance.CB_ProductCopy.SelectedIndex
+                                editIndex = Form1.DefInstance.CB_ProductEdit.SelectedIndex
                                 'fool reload
                                 Form1.DefInstance.LoadProduct()
-                                Form1.DefInstance.CB_ProductCopy.SelectedIndex = tpcount
-                                Form1.DefInstance.CB_ProductEdit.SelectedIndex = aparm
+                                Form1.DefInstance.CB_ProductCopy.SelectedIndex = copyIndex
+                                Form1.DefInstance.CB_ProductEdit.SelectedIndex = editIndex
 
 
                             Else

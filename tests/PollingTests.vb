@@ -2,8 +2,8 @@ Imports System.IO
 Imports System.Reflection
 
 ''' <summary>
-''' The poll (mainloop on Timer5), Timer2 and the form's handlers, through the joins the program
-''' makes, against the sensor stand-in.
+''' The poll (mainloop on Timer5), Timer2 and the form's handlers, run as the program wires
+''' them up, against the sensor stand-in.
 ''' </summary>
 <TestFixture>
 Public Class PollingTests
