@@ -1,5 +1,5 @@
 ''' <summary>
-''' The sensor grids: their layout per sensor type, and the conversions DataRead (Form1.3.vb)
+''' The sensor grids: their layout per sensor type, and the conversions DataRead (Form1.DataRead.vb)
 ''' shows the readings with. Registers are read from InputRegValues and HoldRegValues.
 ''' </summary>
 Partial Public Class Form1
